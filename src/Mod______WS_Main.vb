@@ -14,7 +14,8 @@ Module Mod受注書類印刷WS_Main
              , ReportType.請求明細書, ReportType.請求明細書控 _
              })
 
-        If infos.ShowDialog = DialogResult.OK Then
+        If infos.ShowDialog <> DialogResult.OK Then
+            Exit Sub
         End If
 
         ' Every row shares the first three arguments. The fourth is 0 for the first ten rows and 1
@@ -349,14 +350,13 @@ Module Mod受注書類印刷WS_Main
         ' creates, in that order.
         Dim factory = New ReportFactory("支払い条件", "案件名", "納入場所", "納品日", "送料", "担当者")
 
-        ' The loop runs over SelectedReportType whatever ShowDialog returned above. An empty
-        ' selection leaves reports empty.
         For Each selectedType In infos.SelectedReportType
             ' Create returns a new WSReport per call, so no two selected types share a report
             ' object.
             Dim rpt = factory.Create(selectedType)
             ' Every report is given the same list, so all selected documents print the same rows.
             rpt.DataSource = _FillMsgDatas
+            rpt.PrintDate = infos.SelectedPrintDate
             reports.Add(rpt)
         Next
 

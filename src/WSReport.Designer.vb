@@ -185,7 +185,7 @@ Partial Public Class WSReport
 		'
 		'HinbanTextBox
 		'
-		Me.HinbanTextBox.DataField = "JAN"
+		Me.HinbanTextBox.DataField = "HINBAN"
 		Me.HinbanTextBox.Height = 0.2755905!
 		Me.HinbanTextBox.Left = 2.614173!
 		Me.HinbanTextBox.Name = "HinbanTextBox"
