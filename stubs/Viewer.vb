@@ -48,6 +48,13 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
             AutoScroll = True
             DoubleBuffered = True
             BackColor = SystemColors.AppWorkspace
+            SetStyle(ControlStyles.Selectable, True)
+        End Sub
+
+        ''' <summary>Takes the focus, so that the mouse wheel scrolls the pages.</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            Focus()
         End Sub
 
         Public Property Document As SectionDocument
