@@ -21,6 +21,8 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
             End Get
             Set(value As SectionDocument)
                 ReportViewer.Document = value
+                ' Repaints the whole window, as the window's style changes on showing it do on Windows.
+                FindForm()?.Invalidate()
             End Set
         End Property
     End Class

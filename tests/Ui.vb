@@ -4,7 +4,7 @@ Imports GrapeCity.ActiveReports
 ''' <summary>Drives the program's windows from a timer while a modal window runs its message loop.</summary>
 Friend Module Ui
     ''' <summary>Calls act once on the first visible open form that matches, within 60 seconds.</summary>
-    Friend Sub WhenShown(match As Func(Of Form, Boolean), act As Action(Of Form))
+    Friend Function WhenShown(match As Func(Of Form, Boolean), act As Action(Of Form)) As Timer
         Dim timer As New Timer() With {.Interval = 200}
         Dim started = Date.Now
         AddHandler timer.Tick,
@@ -15,11 +15,31 @@ Friend Module Ui
                 If form IsNot Nothing Then act(form)
             End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
 
-    Friend Sub WhenShown(Of T As Form)(act As Action(Of T))
-        WhenShown(Function(f) TypeOf f Is T, Sub(f) act(DirectCast(f, T)))
-    End Sub
+    Friend Function WhenShown(Of T As Form)(act As Action(Of T)) As Timer
+        Return WhenShown(Function(f) TypeOf f Is T, Sub(f) act(DirectCast(f, T)))
+    End Function
+
+    ''' <summary>Calls act on a preview once its viewer holds the merged document.</summary>
+    Friend Function WhenPreviewed(act As Action(Of mFrmRptPrint, Viewer.Win.Viewer)) As Timer
+        Return WhenShown(Function(f) TypeOf f Is mFrmRptPrint AndAlso ViewerOf(f).Document IsNot Nothing,
+                         Sub(f) act(DirectCast(f, mFrmRptPrint), ViewerOf(f)))
+    End Function
+
+    Friend Function ViewerOf(form As Form) As Viewer.Win.Viewer
+        Return form.Controls.OfType(Of Viewer.Win.Viewer)().First()
+    End Function
+
+    Friend Function Reports(ParamArray types As ReportType()) As List(Of WSReport)
+        Dim factory As New ReportFactory()
+        Return types.Select(Function(t)
+                                Dim report = factory.Create(t)
+                                report.DataSource = OrderLines()
+                                Return report
+                            End Function).ToList()
+    End Function
 
     ''' <summary>A key pressed on the form, through its own key handler.</summary>
     Friend Sub Press(form As Form, key As Keys)
