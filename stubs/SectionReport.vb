@@ -1,7 +1,5 @@
 ' Stand-in for GrapeCity ActiveReports' SectionReport (not the real library): Run binds the report's
 ' sections to its DataSource rows, groups them, breaks pages and leaves the pages in Document.
-Imports System.ComponentModel
-Imports System.Text.RegularExpressions
 Imports GrapeCity.ActiveReports.SectionReportModel
 
 Namespace GrapeCity.ActiveReports

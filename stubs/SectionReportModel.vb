@@ -1,6 +1,5 @@
 ' Stand-in for the sections and controls of GrapeCity ActiveReports' section reports (not the real
 ' library): only what WSReport's designer sets, each control able to hand its printed form to a page.
-Imports System.ComponentModel
 
 Namespace GrapeCity.ActiveReports.SectionReportModel
 
@@ -98,26 +97,29 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         End Function
     End Class
 
-    Public Class Label
+    ''' <summary>A control that prints text in a style of the report's style sheet.</summary>
+    Public MustInherit Class TextControl
         Inherits ARControl
         Public Property DataField As String = ""
-        Public Property HyperLink As String
         Public Property Style As String = ""
         Public Property ClassName As String = ""
         Public Property Text As String = ""
 
+        Protected Overridable ReadOnly Property Inset As PaddingEx
+
         Friend Overrides Function Capture(x As Single, y As Single, report As SectionReport) As PageItem
-            Return New TextItem(Bounds(x, y), Text, report.ResolveStyle(ClassName, Style), Nothing)
+            Return New TextItem(Bounds(x, y), Text, report.ResolveStyle(ClassName, Style), Inset)
         End Function
     End Class
 
+    Public Class Label
+        Inherits TextControl
+        Public Property HyperLink As String
+    End Class
+
     Public Class TextBox
-        Inherits ARControl
+        Inherits TextControl
         Private _value As Object
-        Public Property DataField As String = ""
-        Public Property Style As String = ""
-        Public Property ClassName As String = ""
-        Public Property Text As String = ""
         Public Property OutputFormat As String
         Public Property CurrencyCulture As Globalization.CultureInfo
         Public Property Padding As PaddingEx
@@ -142,9 +144,11 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
             End Set
         End Property
 
-        Friend Overrides Function Capture(x As Single, y As Single, report As SectionReport) As PageItem
-            Return New TextItem(Bounds(x, y), Text, report.ResolveStyle(ClassName, Style), Padding)
-        End Function
+        Protected Overrides ReadOnly Property Inset As PaddingEx
+            Get
+                Return Padding
+            End Get
+        End Property
     End Class
 
     Public Class Line

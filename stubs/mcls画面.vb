@@ -13,13 +13,13 @@ Namespace cls画面
         Public Property PintVewHeight As Integer
 
         ''' <summary>
-        ''' A window as high as the screen's working area (at that screen's proportions) and as wide as
+        ''' A window nine tenths as high as the screen's working area (at that screen's proportions) and as wide as
         ''' it is high, within the screen; a screen up to 1024 wide gets it at its top left corner.
         ''' </summary>
         Public Sub sub画面Check()
             Dim area = Screen.PrimaryScreen.WorkingArea
             Dim width = If(Pint画面解像度 > 0, Pint画面解像度, area.Width)
-            PintFrmHeight = CInt(width * area.Height / area.Width)
+            PintFrmHeight = CInt(width * area.Height / area.Width) * 9 \ 10
             PintFrmWidth = Math.Min(width, PintFrmHeight)
             PintStartPosition = If(width <= 1024, 1, 0)
             PintVewWidth = PintFrmWidth - 20

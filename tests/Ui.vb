@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports GrapeCity.ActiveReports
 
 ''' <summary>Drives the program's windows from a timer while a modal window runs its message loop.</summary>
@@ -43,7 +42,7 @@ Friend Module Ui
 
     ''' <summary>A key pressed on the form, through its own key handler.</summary>
     Friend Sub Press(form As Form, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {New KeyEventArgs(key)})
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {New KeyEventArgs(key)})
     End Sub
 
     ''' <summary>Main's order shape: ten item rows on PAGE 0, three item rows and three total rows on PAGE 1.</summary>
