@@ -54,14 +54,14 @@ Namespace GrapeCity.ActiveReports
 
             Dim previous As Object = Nothing
             For Each row In If(TryCast(DataSource, IEnumerable), New Object() {})
+                Dim rowKeys = _headers.Select(Function(h) Convert.ToString(Evaluate(h.DataField, row))).ToArray()
                 Dim level = 0
-                While previous IsNot Nothing AndAlso level < _headers.Count AndAlso
-                      keys(level) = Convert.ToString(Evaluate(_headers(level).DataField, row))
+                While previous IsNot Nothing AndAlso level < _headers.Count AndAlso keys(level) = rowKeys(level)
                     level += 1
                 End While
                 If previous IsNot Nothing Then CloseGroups(level, previous)
                 For i = level To _headers.Count - 1
-                    keys(i) = Convert.ToString(Evaluate(_headers(i).DataField, row))
+                    keys(i) = rowKeys(i)
                     _groupRows(i) = row
                     _openGroups = i
                     Print(_headers(i), row, i)
@@ -144,9 +144,9 @@ Namespace GrapeCity.ActiveReports
                     If item IsNot Nothing Then _page.Items.Add(item)
                 End If
             Next
-            Dim footer = TryCast(section, GroupFooter)
-            If footer IsNot Nothing AndAlso _footers.IndexOf(footer) < _headers.Count Then
-                For Each cross In _headers(_footers.IndexOf(footer)).Controls.OfType(Of CrossSectionControl)()
+            Dim level = _footers.IndexOf(TryCast(section, GroupFooter))
+            If level >= 0 AndAlso level < _headers.Count Then
+                For Each cross In _headers(level).Controls.OfType(Of CrossSectionControl)()
                     If _crossTops.ContainsKey(cross) Then
                         _page.Items.Add(cross.Span(x, _crossTops(cross), _y + cross.Bottom))
                         _crossTops.Remove(cross)
