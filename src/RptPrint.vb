@@ -6,6 +6,8 @@ Imports GrapeCity.ActiveReports.Export.Pdf.Section
 Public Class RptPrint
     Private reports As IEnumerable(Of GrapeCity.ActiveReports.SectionReport)
     Private frmRptPrint As mFrmRptPrint
+    ' True when this instance built frmRptPrint itself; Preview then disposes it after closing.
+    Private isOwnForm As Boolean
 
     Public Sub New(ByVal report As GrapeCity.ActiveReports.SectionReport)
         Me.New(New GrapeCity.ActiveReports.SectionReport() {report})
@@ -17,6 +19,7 @@ Public Class RptPrint
     End Sub
     Public Sub New(ByVal reports As IEnumerable(Of GrapeCity.ActiveReports.SectionReport))
         Me.New(reports, New mFrmRptPrint())
+        Me.isOwnForm = True
 
     End Sub
 
@@ -28,10 +31,15 @@ Public Class RptPrint
         ' Covers a form passed as Nothing to the two-argument constructors.
         If Me.frmRptPrint Is Nothing Then
             Me.frmRptPrint = New mFrmRptPrint()
+            Me.isOwnForm = True
         End If
         Me.frmRptPrint.Reports = Me.reports
         Me.frmRptPrint.Resolution = resolution
         Me.frmRptPrint.ShowDialog()
+        If Me.isOwnForm Then
+            Me.frmRptPrint.Dispose()
+            Me.frmRptPrint = Nothing
+        End If
     End Sub
 
     Public Sub Print(ByVal printerNm As String)

@@ -19,15 +19,23 @@ Public Class MainTests
     End Sub
 
     <Test>
-    Public Sub AbortEndsWithoutPreview()
-        Dim previewed As Boolean
-        WhenShown(Of FrmSelectReportType)(Sub(f) Press(f, Keys.F1))
-        Using watch = WhenShown(Of mFrmRptPrint)(Sub(f)
-                                                     previewed = True
-                                                     f.Close()
-                                                 End Sub)
-            Mod受注書類印刷WS_Main.main()
-        End Using
-        Assert.That(previewed, [Is].False)
+    Public Sub AbortOrNothingTickedEndsWithoutPreview()
+        Dim untick As Action(Of FrmSelectReportType) = Sub(f)
+                                                           For Each box In f.FlowLayoutPanel1.Controls.OfType(Of CheckBox)()
+                                                               box.Checked = False
+                                                           Next
+                                                           Press(f, Keys.F12)
+                                                       End Sub
+        For Each answer In {Sub(f As FrmSelectReportType) Press(f, Keys.F1), untick}
+            Dim previewed As Boolean
+            WhenShown(answer)
+            Using watch = WhenShown(Of mFrmRptPrint)(Sub(f)
+                                                         previewed = True
+                                                         f.Close()
+                                                     End Sub)
+                Mod受注書類印刷WS_Main.main()
+            End Using
+            Assert.That(previewed, [Is].False)
+        Next
     End Sub
 End Class
