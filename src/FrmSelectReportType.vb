@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>印刷する報告書類を選択するフォーム</summary>
 Public Class FrmSelectReportType
 
