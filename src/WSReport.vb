@@ -107,7 +107,7 @@ Public Class WSReport
 	''' switch here reads it. These fields are set once, so every order in the run gets the same
 	''' headings.
 	''' </summary>
-	Private Sub BaseReport_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
+	Private Sub WSReport_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
 		Me.Fields.Add("TITLE")
 		Me.Fields.Add("DATE")
 		Me.Fields.Add("DEAR")

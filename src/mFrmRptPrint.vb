@@ -145,7 +145,7 @@ Public Class mFrmRptPrint
     End Sub
 #End Region
 
-#Region "ツールバーボタン追加追加"
+#Region "ツールバーボタン追加"
     Protected Overridable Sub AddToolbarButton()
         Dim toolStrip As ToolStrip = Viewer1.Toolbar.ToolStrip
 
